@@ -77,11 +77,13 @@ Public Class frmMain
         End Try
     End Sub
     Sub UpdateProgressBar(ByVal Value As Integer, ByVal Max As Integer, ByVal DoingWhat As String)
+        If InvokeRequired Then Invoke(_DelUpdateProgressBar, Value, Max, DoingWhat) : Return
         ProgressBar1.Maximum = Max
         ProgressBar1.Value = Value
         lblStatus.Text = lblStatus.Text & vbCrLf & DoingWhat
     End Sub
     Sub ReportXMLValues(ByVal updateVersion As String, ByVal downloadLocation As String, ByVal downloadFileSize As String, ByVal changelog As String, ByVal importance As String)
+        If InvokeRequired Then Invoke(_DelReportXMLValues, updateVersion, downloadLocation, downloadFileSize, changelog, importance) : Return
         SupdateVersion = updateVersion
         SdownloadLocation = downloadLocation
         SdownloadFileSize = downloadFileSize
