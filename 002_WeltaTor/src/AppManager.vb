@@ -31,7 +31,7 @@ Public Class AppManager
     ''' <summary>
     ''' URL is not used here; the tab is added to tc1 on frmMain through its Form member.
     ''' </summary>
-    Public Shared Sub AddTab(ByVal oTab As TabPage, Optional ByVal URL As String = "")
+    Public Shared Sub AddTab(ByVal oTab As MdiTabControl.TabPage, Optional ByVal URL As String = "")
         frmMain.tc1.TabPages.Add(oTab.Form)
     End Sub
 
@@ -448,7 +448,7 @@ Public Class AppManager
             g.DrawImage(bmAll, 0, 0, intWidth3, intHeight3)
 
             ''' Save
-            bmSmallExport2.Save(Application.StartupPath + "\tmp.jpg")
+            bmSmallExport2.Save(Application.StartupPath + "/tmp.jpg")
 
             Return bmSmallExport2
 

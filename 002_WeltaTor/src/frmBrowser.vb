@@ -65,7 +65,7 @@ Public Class frmBrowser
                 ' whose thumbnail failed.
                 Dim thumb As Bitmap = AppManager.TakePageThumbnail(wb)
                 IO.Directory.CreateDirectory(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\")
-                thumb.Save(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & TimeStampString)
+                thumb.Save(System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & TimeStampString)
                 thumb.Dispose()
                 AppManager.historydatatable.Rows.Add(newHistoryUrlDataRow)
                 ' Rewrites the whole history table to disk on every completed page, not just the

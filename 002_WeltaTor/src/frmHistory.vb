@@ -65,7 +65,7 @@ Public Class frmHistory
     Private Sub ViewPagesThumbnailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewPagesThumbnailToolStripMenuItem.Click
         Try
             If dtgHistory.CurrentRow.IsNewRow = False Then
-                frmImage.pb.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & dtgHistory.CurrentRow.Cells("InternalReference").Value)
+                frmImage.pb.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & dtgHistory.CurrentRow.Cells("InternalReference").Value)
                 frmImage.Show()
             End If
 
@@ -87,7 +87,7 @@ Public Class frmHistory
                 ' The thumbnail file is named by the row's InternalReference value. A missing
                 ' file, or no current row when the grid is empty, lands in the Catch and shows the
                 ' error image.
-                pbThumbnail.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & dtgHistory.CurrentRow.Cells("InternalReference").Value)
+                pbThumbnail.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & dtgHistory.CurrentRow.Cells("InternalReference").Value)
             End If
 
         Catch ex As Exception

@@ -202,7 +202,7 @@ Public Class frmStart
             ' %AppData%\WeltaTor\Thumbnails. This Try is separate from the title one, so a slot
             ' can show a link with the No_thumbnail image. Image.FromFile keeps the file open for
             ' as long as the image is in use.
-            pbLink1.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 1).Item("InternalReference").ToString)
+            pbLink1.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 1).Item("InternalReference").ToString)
         Catch ex As Exception
             pbLink1.Image = My.Resources.No_thumbnail
         End Try
@@ -217,7 +217,7 @@ Public Class frmStart
         End Try
 
         Try
-            pbLink2.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 2).Item("InternalReference").ToString)
+            pbLink2.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 2).Item("InternalReference").ToString)
         Catch ex As Exception
             pbLink2.Image = My.Resources.No_thumbnail
         End Try
@@ -232,7 +232,7 @@ Public Class frmStart
         End Try
 
         Try
-            pbLink3.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 3).Item("InternalReference").ToString)
+            pbLink3.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 3).Item("InternalReference").ToString)
         Catch ex As Exception
             pbLink3.Image = My.Resources.No_thumbnail
         End Try
@@ -247,7 +247,7 @@ Public Class frmStart
         End Try
 
         Try
-            pbLink4.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 4).Item("InternalReference").ToString)
+            pbLink4.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 4).Item("InternalReference").ToString)
         Catch ex As Exception
             pbLink4.Image = My.Resources.No_thumbnail
         End Try
@@ -262,7 +262,7 @@ Public Class frmStart
         End Try
 
         Try
-            pbLink5.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 5).Item("InternalReference").ToString)
+            pbLink5.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 5).Item("InternalReference").ToString)
         Catch ex As Exception
             pbLink5.Image = My.Resources.No_thumbnail
         End Try
@@ -277,7 +277,7 @@ Public Class frmStart
         End Try
 
         Try
-            pbLink6.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\WeltaTor\Thumbnails\" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 6).Item("InternalReference").ToString)
+            pbLink6.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/WeltaTor/Thumbnails/" & AppManager.historydatatable.Rows(AppManager.historydatatable.Rows.Count - 6).Item("InternalReference").ToString)
         Catch ex As Exception
             pbLink6.Image = My.Resources.No_thumbnail
         End Try

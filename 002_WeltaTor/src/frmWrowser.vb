@@ -109,7 +109,7 @@ Public Class frmWrowser
                 historydatarow("InternalReference") = thumbnailfilename
                 Dim finalimage As Bitmap = AppManager.TakeWageThumbnail(wb)
                 IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & "WeltaTor\Thumbnails\")
-                finalimage.Save(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\" & "WeltaTor\Thumbnails\" & thumbnailfilename)
+                finalimage.Save(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/" & "WeltaTor/Thumbnails/" & thumbnailfilename)
                 finalimage.Dispose()
                 ' The row is added only after the thumbnail has been saved, so if capture or
                 ' saving throws, no history entry is recorded for the page.
