@@ -307,7 +307,7 @@ Namespace StandIn
             Dim width As Integer = Math.Max(ClientSize.Width - 2 * margin, 50)
             contentWidth = 0
             Using font As Font = PageFont(), measure As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(measure)
-                Dim space As Integer = TextRenderer.MeasureText(g, " ", font).Width
+                Dim space As Integer = font.Height \ 3
                 For Each run In runs
                     Dim size As Size
                     If run.ImageSource IsNot Nothing Then
