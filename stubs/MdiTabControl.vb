@@ -96,6 +96,8 @@ Namespace MdiTabControl
         End Property
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            ' Disposing the page disposes its form, whose Disposed comes back here.
+            If Me.Disposing Then Exit Sub
             If disposing AndAlso Parent IsNot Nothing Then
                 If Controls.Contains(hosted) Then Controls.Remove(hosted)
                 Parent.Controls.Remove(Me)

@@ -175,6 +175,8 @@ Public Class frmBrowser
     End Sub
 
     Private Sub frmBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Mono sizes a ToolStripTextBox to its text at each layout: keep the designed width.
+        txtAddress.Control.MinimumSize = New Size(480, 0) : txtAddress.Control.MaximumSize = New Size(480, 0) : ToolStrip1.PerformLayout()
         pnlStatus.Hide()
         Application.DoEvents()
     End Sub

@@ -137,6 +137,8 @@ Public Class frmWrowser
     End Sub
 
     Private Sub frmWrowser_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        ' Mono sizes a ToolStripTextBox to its text at each layout: keep the designed width.
+        txtAddress.Control.MinimumSize = New Size(480, 0) : txtAddress.Control.MaximumSize = New Size(480, 0) : ToolStrip1.PerformLayout()
         AppManager.CurrentFormWrowser = Me
         ' Lets pending window messages run before the first navigation starts.
         Application.DoEvents()
