@@ -242,7 +242,8 @@ Namespace StandIn
                         Using client As New WebClient
                             Dim data As Byte() = client.DownloadData(target)
                             Dim kind As String = If(client.ResponseHeaders("Content-Type"), "text/html")
-                            If Not kind.StartsWith("text") Then Return ""
+                            ' What isn't text (a file, an image) is named by its address, as a browser's title does.
+                            If Not kind.StartsWith("text") Then Return "<title>" & WebUtility.HtmlEncode(Path.GetFileName(target.LocalPath)) & "</title>"
                             Return System.Text.Encoding.UTF8.GetString(data)
                         End Using
                     Case Else
