@@ -51,6 +51,12 @@ Public MustInherit Class BrowserJob
         Return Current(Of T)()
     End Function
 
+    ''' <summary>Opens a page in a new Gecko tab, as the program's openers do.</summary>
+    Protected Function OpenGecko(ByVal page As String, ByVal title As String) As frmBrowser
+        AppManager.AddTab(New MdiTabControl.TabPage(New frmBrowser With {.UrlToGoDirectlyOnStartup = Url(page)}), "")
+        Return OpenedTab(Of frmBrowser)(title)
+    End Function
+
     Protected Shared Sub PressKey(ByVal control As Control, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyEventArgs(key)})
     End Sub

@@ -4,12 +4,6 @@ Imports WeltaTor.My
 Public Class GeckoTabTests
     Inherits BrowserJob
 
-    Private Function OpenGecko(ByVal page As String, ByVal title As String) As frmBrowser
-        Dim browser As New frmBrowser With {.UrlToGoDirectlyOnStartup = Url(page)}
-        AppManager.AddTab(New MdiTabControl.TabPage(browser), "")
-        Return OpenedTab(Of frmBrowser)(title)
-    End Function
-
     <Fact>
     Public Sub AddressBarBackForwardReload_FollowThePages()
         MySettings.Default.SelectedSearchProvider = Url("search?q={searchterms}")

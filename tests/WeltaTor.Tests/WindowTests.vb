@@ -4,11 +4,6 @@ Imports System.Drawing.Imaging
 Public Class WindowTests
     Inherits BrowserJob
 
-    Private Function OpenGecko(ByVal page As String, ByVal title As String) As frmBrowser
-        AppManager.AddTab(New MdiTabControl.TabPage(New frmBrowser With {.UrlToGoDirectlyOnStartup = Url(page)}), "")
-        Return OpenedTab(Of frmBrowser)(title)
-    End Function
-
     Private Function OpenWebKit(ByVal page As String, ByVal title As String) As frmWrowser
         AppManager.AddTab(New MdiTabControl.TabPage(New frmWrowser With {.wUrlToGoDirectlyOnStartup = Url(page)}), "")
         Return OpenedTab(Of frmWrowser)(title)
