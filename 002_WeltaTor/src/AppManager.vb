@@ -441,7 +441,6 @@ Public Class AppManager
 
             intWidth3 = (intWidth + intWidth2) * iWidth3
             intHeight3 = (intHeight + intHeight2) * iWidth3
-            ' 16bpp RGB555 keeps 5 bits per channel, so colours are coarser than in the source.
             ' 24 bits a pixel: GDI+ under Mono can't draw into a 16-bit bitmap.
             Dim bmSmallExport2 As New Bitmap(intWidth3, intHeight3, PixelFormat.Format24bppRgb)
 
