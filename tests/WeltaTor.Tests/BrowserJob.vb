@@ -36,6 +36,12 @@ Public MustInherit Class BrowserJob
         Return server.Url & page
     End Function
 
+    ''' <summary>Searches go to the local server's "search" page, terms joined by "+".</summary>
+    Protected Sub UseLocalSearch()
+        MySettings.Default.SelectedSearchProvider = Url("search?q={searchterms}")
+        MySettings.Default.SelectedSearchProviderTermSeparator = "+"
+    End Sub
+
     ''' <summary>The form in the selected tab of the main window.</summary>
     Protected Function Current(Of T As Form)() As T
         Return TryCast(CType(main.tc1.SelectedTab, MdiTabControl.TabPage).Form, T)

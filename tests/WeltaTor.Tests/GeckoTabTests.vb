@@ -6,8 +6,7 @@ Public Class GeckoTabTests
 
     <Fact>
     Public Sub AddressBarBackForwardReload_FollowThePages()
-        MySettings.Default.SelectedSearchProvider = Url("search?q={searchterms}")
-        MySettings.Default.SelectedSearchProviderTermSeparator = "+"
+        UseLocalSearch()
         Dim browser As frmBrowser = OpenGecko("one.html", "One")
 
         Enter(browser.txtAddress, Url("two.html"))

@@ -62,8 +62,7 @@ Public Class StartPageTests
 
     <Fact>
     Public Sub Enter_TextWithASpace_SearchesThroughTheProvider()
-        MySettings.Default.SelectedSearchProvider = Url("search?q={searchterms}")
-        MySettings.Default.SelectedSearchProviderTermSeparator = "+"
+        UseLocalSearch()
         Dim start As frmStart = StartPage()
         start.TextBox1.Text = "red fox"
         PressKey(start.TextBox1, Keys.Enter)
@@ -73,8 +72,7 @@ Public Class StartPageTests
 
     <Fact>
     Public Sub Buttons_NameTheTextAndSearchOrNavigate()
-        MySettings.Default.SelectedSearchProvider = Url("search?q={searchterms}")
-        MySettings.Default.SelectedSearchProviderTermSeparator = "+"
+        UseLocalSearch()
         Dim start As frmStart = StartPage()
         start.TextBox1.Text = Url("one.html")
         Assert.True(start.Panel8.Visible)

@@ -21,7 +21,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub WebKitTab_NavigatesRecordsHistoryAndOpensNewWindowsInTabs()
-        MySettingsSearch()
+        UseLocalSearch()
         Dim browser As frmWrowser = OpenWebKit("one.html", "One")
         Enter(browser.txtAddress, Url("two.html"))
         Assert.Equal("Two", browser.Text)
@@ -51,11 +51,6 @@ Public Class WindowTests
         ClickAt(browser.wb, MouseButtons.Left, 12, 12)
         OpenedTab(Of frmWrowser)("Two")
         Assert.Equal("Blank", browser.Text)
-    End Sub
-
-    Private Sub MySettingsSearch()
-        WeltaTor.My.MySettings.Default.SelectedSearchProvider = Url("search?q={searchterms}")
-        WeltaTor.My.MySettings.Default.SelectedSearchProviderTermSeparator = "+"
     End Sub
 
     <Fact>
